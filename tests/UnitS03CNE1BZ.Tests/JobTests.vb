@@ -38,6 +38,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job3_MeasuresWhileStarted()
+        ClearRegistry(3)
         Dim main = Start(3)
         Dim cc = Panel(main, 2)
         cc.optMeasStart.PerformClick()
@@ -62,6 +63,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job4_ResetClearsTheCount()
+        ClearRegistry(4)
         Dim main = Start(4)
         Dim cc = Panel(main, 3)
         cc.optMeasStart.PerformClick()
