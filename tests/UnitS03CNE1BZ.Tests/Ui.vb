@@ -73,9 +73,9 @@ Friend Module Ui
     End Function
 
     ''' <summary>Starts frmMain as the program does, with id chosen in dlgSetID.</summary>
-    Function Start(ByVal id As Integer, ByVal ParamArray after() As Action(Of Form)) As frmMain
+    Function Start(ByVal id As Integer) As frmMain
         Dim main As New frmMain
-        Answer(Sub() main.Show(), {ChooseID(id)}.Concat(after).ToArray())
+        Answer(Sub() main.Show(), ChooseID(id))
         Return main
     End Function
 
