@@ -46,12 +46,15 @@ fi
 
 cp "$app/TUSBCNE1.DLL" "$tests/bin/Release/net48/"
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+# The tests clear and save settings: they get a registry of their own under a temporary HOME,
+# so that the settings a user saved under $HOME/.mono/registry stay as they are.
+home=$(mktemp -d)
 set +e
-mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+HOME="$home" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   "$tests/bin/Release/net48/UnitS03CNE1BZ.Tests.dll" -parallel none -noshadow | tee /tmp/unit-tests.$$
 rc=${PIPESTATUS[0]}
 # The plain closing line: N passed, N failed.
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/unit-tests.$$ |
   awk '{ print "tests: " $1 - $2 - $3 - $4 " passed, " $2 + $3 " failed" }'
-rm -f /tmp/unit-tests.$$
+rm -rf /tmp/unit-tests.$$ "$home"
 exit "$rc"
