@@ -405,6 +405,7 @@ Public Class CounterControl
         rc = True
         set1.GetSettingData(mMeasSetting)
       End If
+      set1.Dispose()
     Else
       Dim set2 As dlgSetting2 = New dlgSetting2()
       set2.MeasChannel = mChannelNo
@@ -413,6 +414,7 @@ Public Class CounterControl
         rc = True
         set2.GetSettingData(mMeasSetting)
       End If
+      set2.Dispose()
     End If
 
     '設定変更時

@@ -63,7 +63,8 @@ Public Class frmMain
                 DispErrorMessage(errMsg)
 
                 ' Cancelling the ID dialog or a failed open closes the form from Load, so no panel
-                ' is initialised.
+                ' is initialised and nothing was opened: it closes without the question.
+                RemoveHandler Me.FormClosing, AddressOf frmMain_FormClosing
                 Me.Close()
 
             Else
@@ -82,6 +83,7 @@ Public Class frmMain
             End If
 
         Else
+            RemoveHandler Me.FormClosing, AddressOf frmMain_FormClosing
             Me.Close()
         End If
 

@@ -4,11 +4,11 @@ Public Class RuleTests
     <Fact>
     Public Sub Start_CancelOrAnIDWithNoDevice_EndsTheProgram()
         Dim main As New frmMain
-        Answer(Sub() main.Show(), Sub(f) Click(f, "Cancel_Button"), Box(DialogResult.Yes))
+        Answer(Sub() main.Show(), Sub(f) Click(f, "Cancel_Button"))
         Assert.True(main.IsDisposed)
 
         main = New frmMain
-        Answer(Sub() main.Show(), ChooseID(15), Box(DialogResult.OK), Box(DialogResult.Yes))
+        Answer(Sub() main.Show(), ChooseID(15), Box(DialogResult.OK))
         Assert.Equal("デバイスが見つかりません", Boxes(0))
         Assert.True(main.IsDisposed)
     End Sub
