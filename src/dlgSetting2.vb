@@ -176,13 +176,13 @@ Public Class dlgSetting2
         Try
             ' CInt rounds a fractional entry to the nearest even integer on ties, so "2.5" is
             ' stored as 2.
-            Dim ch0 As Integer = CInt(txtRangeV0.Text)
-            Dim ch1 As Integer = CInt(txtRangeV1.Text)
+            Dim rangeV0 As Integer = CInt(txtRangeV0.Text)
+            Dim rangeV1 As Integer = CInt(txtRangeV1.Text)
             ' Both values must pass before either is stored, so a rejected entry leaves both
             ' rangeV fields unchanged.
-            If ch0 >= min And ch0 <= max And ch1 >= min And ch1 <= max Then
-                mSetData.outset(0).rangeV = ch0
-                mSetData.outset(1).rangeV = ch1
+            If rangeV0 >= min And rangeV0 <= max And rangeV1 >= min And rangeV1 <= max Then
+                mSetData.outset(0).rangeV = rangeV0
+                mSetData.outset(1).rangeV = rangeV1
                 rtn = True
             End If
         Catch ex As Exception
