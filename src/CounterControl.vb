@@ -435,7 +435,7 @@ Public Class CounterControl
   Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
 
     ' The return code is not checked, and the displayed count changes only on the next timer read.
-    Dim ret As Short = TUSBCNE1.Tusbs03cne1_ForcedClear(mdlCounterCtrl.gDevID, CByte(mChannelNo - 1))
+    TUSBCNE1.Tusbs03cne1_ForcedClear(mdlCounterCtrl.gDevID, CByte(mChannelNo - 1))
 
   End Sub
 

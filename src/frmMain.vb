@@ -20,9 +20,7 @@ Public Class frmMain
 
         If flg = True Then
 
-            Dim YesOrNo As DialogResult = System.Windows.Forms.DialogResult.Yes
-
-            YesOrNo = MessageBox.Show("終了してもよろしいですか", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            Dim YesOrNo As DialogResult = MessageBox.Show("終了してもよろしいですか", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
             If YesOrNo = Windows.Forms.DialogResult.Yes Then
 
@@ -46,7 +44,6 @@ Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ret As Short
-        Dim errMsg As String
 
         ' gDevID starts at 0. After OK, Device_Open uses whatever value it holds then.
         gDevID = 0
@@ -59,8 +56,7 @@ Public Class frmMain
             
             If ret <> 0 Then
 
-                errMsg = GetErrorMessage(ret)
-                DispErrorMessage(errMsg)
+                DispErrorMessage(GetErrorMessage(ret))
 
                 ' Cancelling the ID dialog or a failed open closes the form from Load, so no panel
                 ' is initialised and nothing was opened: it closes without the question.

@@ -134,27 +134,27 @@ Module mdlCounterCtrl
                 keyName = "inPola" & CStr(i + 1)
                 ' setdata.inPolaflg needs three elements and outset needs two before the call. An
                 ' unset array throws on the first write and is swallowed like a bad value.
-                setdata.inPolaflg(i) = CByte(GetSetting(appName, SectionName, keyName, CStr(0)))
+                setdata.inPolaflg(i) = CByte(GetSetting(appName, SectionName, keyName, "0"))
             Next
-            setdata.resetNo = CByte(GetSetting(appName, SectionName, "reset", CStr(0)))
+            setdata.resetNo = CByte(GetSetting(appName, SectionName, "reset", "0"))
 
             ' Only channel 1 loads mode and output type. Channels 2 and 3 always get 0 here,
             ' although SaveCHSetting writes those keys for every channel.
             If chNo = 1 Then
-                setdata.modeflg = CByte(GetSetting(appName, SectionName, "mode", CStr(0)))
+                setdata.modeflg = CByte(GetSetting(appName, SectionName, "mode", "0"))
             Else
                 setdata.modeflg = 0
             End If
 
-            setdata.multiNo = CByte(GetSetting(appName, SectionName, "multiple", CStr(0)))
+            setdata.multiNo = CByte(GetSetting(appName, SectionName, "multiple", "0"))
 
             For i As Short = 0 To 1
                 keyName = "outPola" & CStr(i + 1)
-                setdata.outset(i).outPolaflg = CByte(GetSetting(appName, SectionName, keyName, CStr(0)))
+                setdata.outset(i).outPolaflg = CByte(GetSetting(appName, SectionName, keyName, "0"))
 
                 If chNo = 1 Then
                     keyName = "outType" & CStr(i + 1)
-                    setdata.outset(i).outTypeflg = CByte(GetSetting(appName, SectionName, keyName, CStr(0)))
+                    setdata.outset(i).outTypeflg = CByte(GetSetting(appName, SectionName, keyName, "0"))
                 Else
                     setdata.outset(i).outTypeflg = 0
                 End If
@@ -163,10 +163,10 @@ Module mdlCounterCtrl
                 ' SetDeviceCHSetting passes them to SetPrisetData as min and max.
                 If i = 0 Then
                     keyName = "rangeVmin"
-                    setdata.outset(i).rangeV = CInt(GetSetting(appName, SectionName, keyName, CStr(0)))
+                    setdata.outset(i).rangeV = CInt(GetSetting(appName, SectionName, keyName, "0"))
                 Else
                     keyName = "rangeVmax"
-                    setdata.outset(i).rangeV = CInt(GetSetting(appName, SectionName, keyName, CStr(0)))
+                    setdata.outset(i).rangeV = CInt(GetSetting(appName, SectionName, keyName, "0"))
                 End If
 
             Next
@@ -231,16 +231,13 @@ Module mdlCounterCtrl
     '備考      : 
     '******************************************************************************
     Private Function SetPrisetData(ByVal id As Short, ByVal ch As Byte, ByVal min As Int32, ByVal max As Int32) As Short
-        Dim ret As Short
         ' Two elements, min first and max second; for example, rangeV 0 and 1000 give {0, 1000}.
         Dim data(1) As Int32
 
         data(0) = min
         data(1) = max
 
-        ret = TUSBCNE1.Tusbs03cne1_WritePresetData(id, ch, data)
-
-        Return ret
+        Return TUSBCNE1.Tusbs03cne1_WritePresetData(id, ch, data)
     End Function
 
 
