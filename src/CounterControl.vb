@@ -77,7 +77,7 @@ Public Class CounterControl
     mDevflg = mdlCounterCtrl.SetDeviceCHSetting(mdlCounterCtrl.gDevID, CByte(mChannelNo - 1), mMeasSetting) 'デバイスへ設定データを設定
 
     InitDisp()
-    Timer1.Interval = 100
+    Timer1.Interval = mdlCounterCtrl.TMINTERVAL
     Timer1.Enabled = False
   End Sub
 
