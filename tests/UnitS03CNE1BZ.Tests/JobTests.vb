@@ -1,8 +1,8 @@
-''' <summary>One test for each job of ../shared/JOBS.md, through frmMain as the program starts it.</summary>
+''' <summary>One test for each job the program does for its user, through frmMain as the program starts it.</summary>
 Public Class JobTests
 
     <Fact>
-    Public Sub Job1_StartAndConnect()
+    Public Sub StartsAndConnects()
         Dim main = Start(1)
         Assert.Equal("エンコーダカウンタ(装置ID番号：1)", main.Text)
         For ch = 1 To 3
@@ -13,7 +13,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job2_LoadsAppliesAndShowsChannelSettings()
+    Public Sub LoadsAppliesAndShowsChannelSettings()
         ClearRegistry(2)
         SaveSetting("UnitCNE1BZ_ID2", "SetCH1", "rangeVmin", "-100")
         SaveSetting("UnitCNE1BZ_ID2", "SetCH1", "outType1", "1")
@@ -37,7 +37,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job3_MeasuresWhileStarted()
+    Public Sub MeasuresWhileStarted()
         ClearRegistry(3)
         Dim main = Start(3)
         Dim cc = Panel(main, 2)
@@ -62,7 +62,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ResetClearsTheCount()
+    Public Sub ResetClearsTheCount()
         ClearRegistry(4)
         Dim main = Start(4)
         Dim cc = Panel(main, 3)
@@ -77,7 +77,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job5_EditsCH1Settings()
+    Public Sub EditsCH1Settings()
         ClearRegistry(5)
         Dim main = Start(5)
         Dim cc = Panel(main, 1)
@@ -125,7 +125,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job6_EditsCH3Settings()
+    Public Sub EditsCH3Settings()
         ClearRegistry(6)
         Dim main = Start(6)
         Dim cc = Panel(main, 3)
@@ -160,7 +160,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job7_SettingsLastPerDeviceID()
+    Public Sub SettingsLastPerDeviceID()
         ClearRegistry(7)
         ClearRegistry(8)
         Dim main = Start(7)
@@ -180,7 +180,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job8_ClosesOnlyWhenStoppedAndConfirmed()
+    Public Sub ClosesOnlyWhenStoppedAndConfirmed()
         Dim main = Start(9)
         Dim cc = Panel(main, 1)
         cc.optMeasStart.PerformClick()
