@@ -207,9 +207,9 @@ Public Class CounterControl
   Private Sub DispSetting()
 
 
-    '入力極性　Ｚ相、Ａ相、Ｂ相　正論理／負論理
+    '入力極性　Ａ相、Ｂ相、Ｚ相　正論理／負論理
 
-    'Z相
+    'A相
     If (mMeasSetting.inPolaflg(0) = 0) Then
       lblSIP11.ForeColor = mdlCounterCtrl.ENABLECOLOR
       lblSIP12.ForeColor = mdlCounterCtrl.DISABLECOLOR
@@ -218,7 +218,7 @@ Public Class CounterControl
       lblSIP12.ForeColor = mdlCounterCtrl.ENABLECOLOR
     End If
 
-    'A相
+    'B相
     If (mMeasSetting.inPolaflg(1) = 0) Then
       lblSIP21.ForeColor = mdlCounterCtrl.ENABLECOLOR
       lblSIP22.ForeColor = mdlCounterCtrl.DISABLECOLOR
@@ -226,7 +226,7 @@ Public Class CounterControl
       lblSIP21.ForeColor = mdlCounterCtrl.DISABLECOLOR
       lblSIP22.ForeColor = mdlCounterCtrl.ENABLECOLOR
     End If
-    'B相
+    'Z相
     If (mMeasSetting.inPolaflg(2) = 0) Then
       lblSIP31.ForeColor = mdlCounterCtrl.ENABLECOLOR
       lblSIP32.ForeColor = mdlCounterCtrl.DISABLECOLOR
